@@ -136,7 +136,7 @@ Public Class frmMain
         lblEmail.Text = ds.Tables("PirteyEsek").Rows(0).Item("Email")
 
         ' The logo file name is taken relative to the pics folder beside the application.
-        LogoEsek = App_Path() + "\pics\" & ds.Tables("PirteyEsek").Rows(0).Item("Logo")
+        LogoEsek = App_Path() + "/pics/" & ds.Tables("PirteyEsek").Rows(0).Item("Logo")
         imgLogo.Load(LogoEsek)
         imgLogo.SizeMode = PictureBoxSizeMode.Zoom
 
@@ -196,7 +196,7 @@ Public Class frmMain
 
                     lblShemOved.Text = dsSS.Tables("Sisma").Rows(0).Item("Fname") & " " & dsSS.Tables("Sisma").Rows(0).Item("Lname")
                     Dim Ovedi As Int64 = dsSS.Tables("Sisma").Rows(0).Item("OvedId")
-                    imgOvedPic.Load(App_Path() + "\pics\" & dsSS.Tables("Sisma").Rows(0).Item("OvedPic"))
+                    imgOvedPic.Load(App_Path() + "/pics/" & dsSS.Tables("Sisma").Rows(0).Item("OvedPic"))
                     imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom
 
                     dsSS.Clear()

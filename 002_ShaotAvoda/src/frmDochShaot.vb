@@ -249,7 +249,7 @@ Public Class frmDochShaot
 
         ' The picture file name comes from OvedPic and is looked for under the pics folder of
         ' App_Path().
-        imgOvedPic.Load(App_Path() & "\pics\" & dsPT.Tables("PirteyOved").Rows(0).Item("OvedPic"))
+        imgOvedPic.Load(App_Path() & "/pics/" & dsPT.Tables("PirteyOved").Rows(0).Item("OvedPic"))
         imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom
 
         lblSacharYomi.Text = dsPT.Tables("PirteyOved").Rows(0).Item("SacharShaa")

@@ -338,7 +338,7 @@ Public Class frmMain
         Me.lblTelFax.Text = "טלפון: " & ds.Tables("PirteyEsek").Rows(0).Item("Tel") & " / " & "פקס: " & ds.Tables("PirteyEsek").Rows(0).Item("Fax")
         Me.lblEmail.Text = ds.Tables("PirteyEsek").Rows(0).Item("Email")
 
-        LogoEsek = App_Path() + "\pics\" & ds.Tables("PirteyEsek").Rows(0).Item("Logo")
+        LogoEsek = App_Path() + "/pics/" & ds.Tables("PirteyEsek").Rows(0).Item("Logo")
         imgLogo.Load(LogoEsek)
         imgLogo.SizeMode = PictureBoxSizeMode.Zoom
 

@@ -123,7 +123,7 @@ Public Class frmOvdim
 
                 ds.Tables("HosafatOved").Rows.Add(dr) 'מוסיף את השורה לטבלת עובד
                 da.Update(ds, "HosafatOved")
-                DestinationFile = App_Path() & "\Pics\" & ShemKovetzChadash ' קובע לאן תיעתק הקובץ - תיקייה קבועה
+                DestinationFile = App_Path() & "/Pics/" & ShemKovetzChadash ' קובע לאן תיעתק הקובץ - תיקייה קבועה
                 ' The row already stores the picture name, and the file is copied after the
                 ' database update. NoPic.jpg means no picture was chosen, so nothing is copied.
                 If ShemKovetzChadash <> "NoPic.jpg" Then CopyFile(SourceFile, DestinationFile)
@@ -261,7 +261,7 @@ Public Class frmOvdim
                 dsUC.Tables("Idkun").Rows(0)("Remark") = txtRemark.Text 'עדכון טבלת עובד בהיבט הערות
 
 
-                DestinationFile = App_Path() & "\Pics\" & ShemKovetzChadash ' קובע לאן תיעתק הקובץ - תיקייה קבועה
+                DestinationFile = App_Path() & "/Pics/" & ShemKovetzChadash ' קובע לאן תיעתק הקובץ - תיקייה קבועה
                 ' The picture is copied only when a new file was picked that differs from the
                 ' loaded name. Otherwise the OvedPic column is left as it was and no file is
                 ' copied.
@@ -444,7 +444,7 @@ Public Class frmOvdim
         txtSisma.Text = "0000"
         txtEmail.Text = ""
         txtRemark.Text = "ללא הערות"
-        imgOvedPic.Load(App_Path() & "\pics\NoPic.jpg")
+        imgOvedPic.Load(App_Path() & "/pics/NoPic.jpg")
         imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom
         ' NoPic.jpg marks a new record that has no picture of its own yet.
         ShemKovetzChadash = "NoPic.jpg"
@@ -732,7 +732,7 @@ Public Class frmOvdim
         ' Both names start equal to the stored one, so an update sees no picture change until a
         ' new file is picked.
         ShemKovetzChadash = txtOvedPic.Text
-        imgOvedPic.Load(App_Path() & "\pics\" & txtOvedPic.Text)  'מכניס תמונה כאשר הטקסטבוקס מעודכן
+        imgOvedPic.Load(App_Path() & "/pics/" & txtOvedPic.Text)  'מכניס תמונה כאשר הטקסטבוקס מעודכן
         imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom 'מתאים את התמונה ל-imgOvedPic
         MaxRowsUC = dsUC.Tables("Oved").Rows.Count  'סופרים את כמות השורות במאגר הנתונים לפי מגבלת המשתמש
         incDecUC = 0

@@ -1,0 +1,6 @@
+''' <summary>
+''' Shows the hours report that frmDochShaot.btnPrint hands to rpvShaot.
+''' </summary>
+Public Class frmDochPrint
+
+End Class
