@@ -5,13 +5,15 @@ Imports Mono.Data.Sqlite
 ''' <summary>
 ''' Closes the message boxes and dialogs that the forms open while an action runs, and keeps what the
 ''' boxes said. A WinForms timer ticks inside their modal loops; each tick answers the newest one: a
-''' message box with the given answer, another dialog through onForm and then Close.
+''' message box with the given answer, another dialog through onForm and then Close, once it has been
+''' open for half a second (Mono's file dialog deadlocks when closed while it still reads its folder).
 ''' </summary>
 Public Class Dialogs
     Public ReadOnly Texts As New List(Of String)
     Private ReadOnly answer As DialogResult
     Private ReadOnly onForm As Action(Of Form)
     Private ReadOnly handled As New HashSet(Of Form)
+    Private ReadOnly opened As New Dictionary(Of Form, Date)
 
     Private Sub New(answer As DialogResult, onForm As Action(Of Form))
         Me.answer = answer
@@ -38,12 +40,15 @@ Public Class Dialogs
     Private Sub Tick(sender As Object, e As EventArgs)
         Dim modal As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not handled.Contains(f))
         If modal Is Nothing Then Return
-        handled.Add(modal)
         Dim text As FieldInfo = modal.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If text IsNot Nothing Then
+            handled.Add(modal)
             Texts.Add(modal.Text & ": " & CStr(text.GetValue(modal)))
             modal.DialogResult = answer
         Else
+            If Not opened.ContainsKey(modal) Then opened(modal) = Now
+            If Now < opened(modal).AddSeconds(0.5) Then Return
+            handled.Add(modal)
             If onForm IsNot Nothing Then onForm(modal)
             modal.Close()
         End If
@@ -147,7 +152,8 @@ Public Class Db
     End Function
 
     Public Shared Sub AddShift(ovedId As Long, day As Date, timeIn As String, timeOut As String, Optional remark As String = "")
-        Exec("INSERT INTO tblShaot (OvedId, Sisma, Wdate, TimeIn, TimeOut, Remark) VALUES (@p0, '', @p1, @p2, @p3, @p4)",
+        Exec("INSERT INTO tblShaot (OvedId, Sisma, Wdate, TimeIn, TimeOut, Remark) " &
+             "VALUES (@p0, (SELECT Sisma FROM tblOvdim WHERE OvedId = @p0), @p1, @p2, @p3, @p4)",
              ovedId, day, CDate(timeIn), CDate(timeOut), remark)
     End Sub
 End Class
