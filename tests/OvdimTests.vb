@@ -63,4 +63,105 @@ Public Class OvdimTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AddChecksTheCodeTheWageTheBaseAndTheLastNameInOrder()
+        Ui.Run(Sub()
+                   Db.Create()
+                   Db.AddEmployee("דנה", "כהן", "1234")
+                   Dim ovdim As ShaotAvoda.frmOvdim = OpenOvdim()
+                   Dim steps As New List(Of Tuple(Of String, String, String, String, String)) From {
+                       Tuple.Create("0999", "0", "0", "", "הסיסמא שגויה"),
+                       Tuple.Create("123", "0", "0", "", "הסיסמא שגויה"),
+                       Tuple.Create("1234", "0", "0", "", "כבר קיימת עבור עובד אחר"),
+                       Tuple.Create("2345", "0", "0", "", "חובה לקבוע שכר לשעה"),
+                       Tuple.Create("2345", "10000", "0", "", "חובה לקבוע שכר לשעה"),
+                       Tuple.Create("2345", "9999", "0", "", "חובה לקבוע בסיס יומי"),
+                       Tuple.Create("2345", "9999", "12", "", "חובה לקבוע בסיס יומי"),
+                       Tuple.Create("2345", "9999", "11.5", "", "יש להקליד שם משפחה")}
+                   For Each [step] In steps
+                       FillNew(ovdim, [step].Item1, [step].Item2, [step].Item3, [step].Item4)
+                       Dim boxes As Dialogs = Dialogs.Run(Sub() ovdim.btnSave.PerformClick())
+                       Assert.Contains([step].Item5, boxes.Texts(0))
+                       Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM tblOvdim"))
+                   Next
+                   FillNew(ovdim, "2345", "9999", "11.5", "לוי")
+                   Assert.Contains("בוצע בהצלחה", Dialogs.Run(Sub() ovdim.btnSave.PerformClick()).All)
+                   Assert.Equal("NoPic.jpg", Db.Scalar("SELECT OvedPic FROM tblOvdim WHERE Sisma = '2345'"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UpdatesTheChosenEmployeeWhoseOwnCodePasses()
+        Ui.Run(Sub()
+                   Db.Create()
+                   Db.AddEmployee("דנה", "כהן", "1234")
+                   Db.AddEmployee("רון", "לוי", "2345")
+                   Dim ovdim As ShaotAvoda.frmOvdim = OpenOvdim()
+                   Choose(ovdim, "לוי")
+                   ovdim.txtFname.Text = "רונן"
+                   ovdim.txtSacharShaa.Text = "52.5"
+                   Assert.Contains("הפרטים עודכנו בהצלחה", Dialogs.Run(Sub() ovdim.btnUpdate.PerformClick()).All)
+                   Assert.Equal("רונן", Db.Scalar("SELECT Fname FROM tblOvdim WHERE Sisma = '2345'"))
+                   Assert.Equal(52.5, Db.Scalar("SELECT SacharShaa FROM tblOvdim WHERE Sisma = '2345'"))
+                   Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM tblOvdim WHERE Fname = 'דנה'"))
+
+                   ovdim.txtSisma.Text = "1234"
+                   Assert.Contains("כבר קיימת עבור עובד אחר", Dialogs.Run(Sub() ovdim.btnUpdate.PerformClick()).All)
+                   Assert.Equal("2345", Db.Scalar("SELECT Sisma FROM tblOvdim WHERE Fname = 'רונן'"))
+                   ovdim.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAsksFirstRemovesTheHoursAndKeepsTheLastEmployee()
+        Ui.Run(Sub()
+                   Db.Create()
+                   Db.AddEmployee("דנה", "כהן", "1234")
+                   Dim ovedId As Long = Db.AddEmployee("רון", "לוי", "2345")
+                   Db.AddShift(ovedId, Today, "08:00", "16:00")
+                   Dim ovdim As ShaotAvoda.frmOvdim = OpenOvdim()
+                   Choose(ovdim, "לוי")
+                   Assert.Contains("פעולת מחיקת העובד בוטלה", Dialogs.Run(Sub() ovdim.btnDeleteOved.PerformClick(), DialogResult.No).All)
+                   Assert.Equal(2L, Db.Scalar("SELECT COUNT(*) FROM tblOvdim"))
+
+                   Dim boxes As Dialogs = Dialogs.Run(Sub() ovdim.btnDeleteOved.PerformClick(), DialogResult.Yes)
+                   Assert.Contains("רון לוי", boxes.Texts(0))
+                   Assert.Contains("המחיקה בוצעה בהצלחה", boxes.All)
+                   Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM tblOvdim WHERE OvedId = @p0", ovedId))
+                   Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM tblShaot"))
+
+                   Choose(ovdim, "כהן")
+                   Assert.Contains("לא ניתן לבצע מחיקה זו", Dialogs.Run(Sub() ovdim.btnDeleteOved.PerformClick()).All)
+                   Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM tblOvdim"))
+                   ovdim.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancelClosesAndEmailOpensFilledForTheEmployee()
+        Ui.Run(Sub()
+                   Db.Create()
+                   Db.AddEmployee("דנה", "כהן", "1234")
+                   Dim ovdim As ShaotAvoda.frmOvdim = OpenOvdim()
+                   Choose(ovdim, "כהן")
+                   Dim sentTo As String = Nothing, subject As String = Nothing
+                   Dialogs.Run(Sub() ovdim.btnSendEmailToOved.PerformClick(),
+                               onForm:=Sub(f)
+                                           sentTo = CType(f, ShaotAvoda.frmEmail).txtTo.Text
+                                           subject = CType(f, ShaotAvoda.frmEmail).txtSubject.Text
+                                       End Sub)
+                   Assert.Equal("דנה@mail.example", sentTo)
+                   Assert.Equal("הודעה לעובד דנה כהן", subject)
+
+                   Dim email As ShaotAvoda.frmEmail = MyProject.Forms.frmEmail
+                   email.Show()
+                   email.txtTo.Text = ""
+                   Assert.Contains("יש להוסיף נמען", Dialogs.Run(Sub() email.btnSend.PerformClick()).All)
+                   email.Dispose()
+
+                   Assert.Contains("לא בוצעה אף פעולה", Dialogs.Run(Sub() ovdim.btnBitul.PerformClick()).All)
+                   Assert.True(ovdim.IsDisposed)
+               End Sub)
+    End Sub
+
 End Class

@@ -1,0 +1,106 @@
+Imports ShaotAvoda.My
+
+''' <summary>
+''' The hours report (frmDochShaot): each shift and each day split into 100% / 125% / 150% over the
+''' employee's daily base, the day's pay, the month's totals, and its print (frmDochPrint).
+''' </summary>
+Public Class DochShaotTests
+
+    Private Shared ReadOnly Day1 As Date = New Date(Today.Year, Today.Month, 1)
+    Private Shared ReadOnly Day2 As Date = Day1.AddDays(1)
+
+    ' Day 1: one shift of 11.5 hours. Day 2: two shifts, of 5 and 6 hours. Base 8 hours, 40 an hour.
+    Private Shared Function OpenDoch() As ShaotAvoda.frmDochShaot
+        Db.Create()
+        Dim ovedId As Long = Db.AddEmployee("דנה", "כהן", "1234", 40, 8)
+        Db.AddShift(ovedId, Day1, "08:00", "19:30", "ארוך")
+        Db.AddShift(ovedId, Day2, "14:00", "20:00", "ערב")
+        Db.AddShift(ovedId, Day2, "08:00", "13:00", "בוקר")
+        Dim doch As ShaotAvoda.frmDochShaot = MyProject.Forms.frmDochShaot
+        doch.Show()
+        doch.dtgOvdimList.CurrentCell = doch.dtgOvdimList.Rows(0).Cells(1)
+        Return doch
+    End Function
+
+    Private Shared Function Cells(grid As DataGridView, ParamArray columns() As String) As String
+        Return String.Join(" | ", grid.Rows.Cast(Of DataGridViewRow)().Select(
+            Function(r) String.Join(" ", columns.Select(Function(c) CStr(r.Cells(c).FormattedValue)))))
+    End Function
+
+    ' What frmDochPrint shows: the columns (name=caption), the rows, and every text of the report.
+    Private Shared Function Print(doch As ShaotAvoda.frmDochShaot) As String()
+        Dim shown() As String = Nothing
+        Dialogs.Run(Sub() doch.btnPrint.PerformClick(),
+                    onForm:=Sub(f)
+                                Dim report As Control = CType(f, ShaotAvoda.frmDochPrint).rpvShaot
+                                Dim grid As DataGridView = report.Controls.OfType(Of DataGridView)().Single()
+                                Dim columns() As String = grid.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Name).ToArray()
+                                shown = {String.Join(" ", grid.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Name & "=" & c.HeaderText)),
+                                         Cells(grid, columns),
+                                         String.Join(vbLf, report.Controls.Cast(Of Control)().Select(Function(c) c.Text))}
+                            End Sub)
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub SumsEachDayBeforeTheSplitAndPaysIt()
+        Ui.Run(Sub()
+                   Dim doch As ShaotAvoda.frmDochShaot = OpenDoch()
+                   Assert.Equal(Format(Day1, "dd/MM/yyyy") & " 11.50 8.00 2.00 1.50 510.00 | " &
+                                Format(Day2, "dd/MM/yyyy") & " 11.00 8.00 2.00 1.00 480.00",
+                                Cells(doch.dtgSikumShaot, "Wdate", "SachShaot", "Regilot", "Sach125", "Sach150", "SacharYomi"))
+                   Assert.Equal({"2", "22.50", "16.00", "4.00", "2.50"},
+                                {doch.lblSachYamim.Text, doch.lblSachShaot.Text, doch.lblSachRegilot.Text, doch.lblSach125.Text, doch.lblSach150.Text})
+                   Assert.Equal(Format(990, "currency"), doch.lblSachSachar.Text)
+                   doch.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SplitsEachShiftOnItsOwnInTheInOutView()
+        Ui.Run(Sub()
+                   Dim doch As ShaotAvoda.frmDochShaot = OpenDoch()
+                   doch.rdbInOutOnly.Checked = True
+                   Assert.True(doch.dtgShaotChodshi.Visible)
+                   Assert.Equal("08:00 19:30 ארוך 11.50 8.00 2.00 1.50 | 08:00 13:00 בוקר 5.00 5.00 0.00 0.00 | 14:00 20:00 ערב 6.00 6.00 0.00 0.00",
+                                Cells(doch.dtgShaotChodshi, "TimeIn", "TimeOut", "tblShaot.Remark", "SachShaot", "Regilot", "Sach125", "Sach150"))
+                   Assert.Equal("1234", doch.dtgShaotChodshi.Rows(0).Cells("Sisma").Value)
+                   doch.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrintsTheDailySummaryWithOrWithoutPay()
+        Ui.Run(Sub()
+                   Dim doch As ShaotAvoda.frmDochShaot = OpenDoch()
+                   Dim shown() As String = Print(doch)
+                   Assert.Equal("Wdate=תאריך SachShaot=סך שעות Regilot=רגילות Sach125=125% Sach150=150% SacharYomi=שכר יומי", shown(0))
+                   Assert.Equal(Format(Day1, "dd/MM/yyyy") & " 11.50 8.00 2.00 1.50 510.00 | " &
+                                Format(Day2, "dd/MM/yyyy") & " 11.00 8.00 2.00 1.00 480.00", shown(1))
+                   Assert.Contains("סך שעות: 22.50   רגילות: 16.00   125%: 4.00   150%: 2.50   שכר יומי: " & doch.lblSachSachar.Text, shown(2))
+                   Assert.Contains("דנה כהן לחודש", shown(2))
+                   Assert.Contains("שם העסק", shown(2))
+
+                   doch.chkLeloSachar.Checked = True
+                   shown = Print(doch)
+                   Assert.Equal("Wdate=תאריך SachShaot=סך שעות Regilot=רגילות Sach125=125% Sach150=150%", shown(0))
+                   Assert.DoesNotContain("שכר", shown(2))
+                   doch.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrintsTheInOutViewWithTimesAndRemarks()
+        Ui.Run(Sub()
+                   Dim doch As ShaotAvoda.frmDochShaot = OpenDoch()
+                   doch.rdbInOutOnly.Checked = True
+                   Dim shown() As String = Print(doch)
+                   Assert.Equal("Wdate=תאריך TimeIn=כניסה TimeOut=יציאה Remark=הערה SachShaot=סך שעות Regilot=רגילות Sach125=125% Sach150=150%", shown(0))
+                   Assert.Equal(Format(Day1, "dd/MM/yyyy") & " 08:00 19:30 ארוך 11.50 8.00 2.00 1.50 | " &
+                                Format(Day2, "dd/MM/yyyy") & " 08:00 13:00 בוקר 5.00 5.00 0.00 0.00 | " &
+                                Format(Day2, "dd/MM/yyyy") & " 14:00 20:00 ערב 6.00 6.00 0.00 0.00", shown(1))
+                   doch.Dispose()
+               End Sub)
+    End Sub
+
+End Class
