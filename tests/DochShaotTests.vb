@@ -16,6 +16,7 @@ Public Class DochShaotTests
         Db.AddShift(ovedId, Day1, "08:00", "19:30", "ארוך")
         Db.AddShift(ovedId, Day2, "14:00", "20:00", "ערב")
         Db.AddShift(ovedId, Day2, "08:00", "13:00", "בוקר")
+        Db.AddEmployee("רון", "לוי", "2345", paeil:="לא")
         Dim doch As ShaotAvoda.frmDochShaot = MyProject.Forms.frmDochShaot
         doch.Show()
         doch.dtgOvdimList.CurrentCell = doch.dtgOvdimList.Rows(0).Cells(1)
@@ -52,6 +53,9 @@ Public Class DochShaotTests
                    Assert.Equal({"2", "22.50", "16.00", "4.00", "2.50"},
                                 {doch.lblSachYamim.Text, doch.lblSachShaot.Text, doch.lblSachRegilot.Text, doch.lblSach125.Text, doch.lblSach150.Text})
                    Assert.Equal(Format(990, "currency"), doch.lblSachSachar.Text)
+                   Assert.Equal(1, doch.dtgOvdimList.Rows.Count)
+                   doch.chkLoPaeil.Checked = True
+                   Assert.Equal(2, doch.dtgOvdimList.Rows.Count)
                    doch.Dispose()
                End Sub)
     End Sub

@@ -408,7 +408,7 @@ Public Class frmMain
                 If EdtLeft > 0 Then
                     lblPticha.Text = "התוכנה בשכירות למשך שנה. נותרו עוד " & EdtLeft & " ימים לשימוש פעיל ללא הגבלה"
                 Else
-                    lblPticha.Text = "התוכנה בשכירות למשך שנה. זמן השימוש בתוכנה הסתיים לפני " & EdtLeft & " ימים. נא צור קשר: 050-0000000 / 052-0000000"
+                    lblPticha.Text = "התוכנה בשכירות למשך שנה. זמן השימוש בתוכנה הסתיים לפני " & -EdtLeft & " ימים. נא צור קשר: 050-0000000 / 052-0000000"
                 End If
 
                 If TodayDate > Edt Then
@@ -438,7 +438,7 @@ Public Class frmMain
                 If EdtLeft > 0 Then
                     lblPticha.Text = "התוכנה לתקופת ניסיון למשך חודש. נותרו עוד " & EdtLeft & " ימים לשימוש פעיל ללא הגבלה"
                 Else
-                    lblPticha.Text = "התוכנה לתקופת ניסיון למשך חודש. זמן השימוש בתוכנה הסתיים לפני " & EdtLeft & " ימים. נא צור קשר: 050-0000000 / 052-0000000"
+                    lblPticha.Text = "התוכנה לתקופת ניסיון למשך חודש. זמן השימוש בתוכנה הסתיים לפני " & -EdtLeft & " ימים. נא צור קשר: 050-0000000 / 052-0000000"
                 End If
 
                 If TodayDate > Edt Then
