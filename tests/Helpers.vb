@@ -5,24 +5,26 @@ Imports Mono.Data.Sqlite
 ''' <summary>
 ''' Closes the message boxes and dialogs that the forms open while an action runs, and keeps what the
 ''' boxes said. A WinForms timer ticks inside their modal loops; each tick answers the newest one: a
-''' message box with the given answer, another dialog through onForm and then Close, once it has been
-''' open for half a second (Mono's file dialog deadlocks when closed while it still reads its folder).
+''' message box through onBox and then with the given answer, another dialog through onForm and then
+''' Close, once it has been open for half a second (Mono's file dialog deadlocks when closed while it still reads its folder).
 ''' </summary>
 Public Class Dialogs
     Public ReadOnly Texts As New List(Of String)
     Private ReadOnly answer As DialogResult
     Private ReadOnly onForm As Action(Of Form)
+    Private ReadOnly onBox As Action(Of Form)
     Private ReadOnly handled As New HashSet(Of Form)
     Private ReadOnly opened As New Dictionary(Of Form, Date)
 
-    Private Sub New(answer As DialogResult, onForm As Action(Of Form))
+    Private Sub New(answer As DialogResult, onForm As Action(Of Form), onBox As Action(Of Form))
         Me.answer = answer
         Me.onForm = onForm
+        Me.onBox = onBox
     End Sub
 
     Public Shared Function Run(action As Action, Optional answer As DialogResult = DialogResult.Yes,
-                               Optional onForm As Action(Of Form) = Nothing) As Dialogs
-        Dim d As New Dialogs(answer, onForm)
+                               Optional onForm As Action(Of Form) = Nothing, Optional onBox As Action(Of Form) = Nothing) As Dialogs
+        Dim d As New Dialogs(answer, onForm, onBox)
         Using timer As New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler timer.Tick, AddressOf d.Tick
             timer.Start()
@@ -44,6 +46,7 @@ Public Class Dialogs
         If text IsNot Nothing Then
             handled.Add(modal)
             Texts.Add(modal.Text & ": " & CStr(text.GetValue(modal)))
+            If onBox IsNot Nothing Then onBox(modal)
             modal.DialogResult = answer
         Else
             If Not opened.ContainsKey(modal) Then opened(modal) = Now

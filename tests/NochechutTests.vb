@@ -57,4 +57,26 @@ Public Class NochechutTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ARefreshUnderTheWrongCodeBoxLeavesTheClockWorking()
+        Ui.Run(Sub()
+                   Dim clock As Nochechut.frmMain = OpenClock(Today.AddDays(30))
+                   Dim refresh As Exception = Nothing
+                   ' While the box is open, tmrNow_Tick at second 30 refreshes the present list.
+                   Dialogs.Run(Sub() Ui.PressEnter(clock, "txtPassword_KeyPress", clock.txtPassword, "9999"),
+                               onBox:=Sub(box)
+                                          Try
+                                              Ui.CallPrivate(clock, "OvdimNow")
+                                          Catch ex As Exception
+                                              refresh = ex
+                                          End Try
+                                      End Sub)
+                   Assert.Null(refresh)
+
+                   Enter(clock, "08:00:30", "1234")
+                   Assert.Equal("דנה כהן", clock.dtgOvdimNow.Rows(0).Cells(2).Value)
+                   clock.Dispose()
+               End Sub)
+    End Sub
+
 End Class

@@ -57,7 +57,9 @@ Public Class frmMain
 
     Private Sub OvdimNow()
 
-        con.Open()
+        If con.State = ConnectionState.Closed Then
+            con.Open()
+        End If
         ' ds is shared with HatzegPirteyEsek. Clear empties every table in it, not just OvdimList.
         ds.Clear()
 
