@@ -61,6 +61,29 @@ Public Class DochShaotTests
     End Sub
 
     <Fact>
+    Public Sub ShowsAnEmployeeStillAtWorkWithNoAddressNorPicture()
+        Ui.Run(Sub()
+                   Db.Create()
+                   Dim ovedId As Long = Db.AddEmployee("דנה", "כהן", "1234", 40, 8)
+                   Db.Exec("UPDATE tblOvdim SET Address = NULL, OvedPic = 'missing.jpg'")
+                   ' The clock's open shift: today's date and time in, TimeOut 0 until the clock-out.
+                   Db.Exec("INSERT INTO tblShaot (OvedId, Sisma, Wdate, TimeIn, TimeOut, Remark) VALUES (@p0, '1234', @p1, @p2, 0, '')",
+                           ovedId, Today, Today.AddHours(8))
+                   Dim doch As ShaotAvoda.frmDochShaot = MyProject.Forms.frmDochShaot
+                   doch.Show()
+                   doch.dtgOvdimList.CurrentCell = doch.dtgOvdimList.Rows(0).Cells(1)
+                   Assert.StartsWith(", עיר", doch.lblBasic.Text)
+                   Assert.Equal(64, doch.imgOvedPic.Image.Width)
+                   Assert.Equal(Format(Today, "dd/MM/yyyy") & " 0.00 0.00 0.00 0.00 0.00",
+                                Cells(doch.dtgSikumShaot, "Wdate", "SachShaot", "Regilot", "Sach125", "Sach150", "SacharYomi"))
+                   Assert.Equal({"1", "0.00", Format(0, "currency")}, {doch.lblSachYamim.Text, doch.lblSachShaot.Text, doch.lblSachSachar.Text})
+                   doch.rdbInOutOnly.Checked = True
+                   Assert.Equal("08:00 00:00 0.00", Cells(doch.dtgShaotChodshi, "TimeIn", "TimeOut", "SachShaot"))
+                   doch.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SplitsEachShiftOnItsOwnInTheInOutView()
         Ui.Run(Sub()
                    Dim doch As ShaotAvoda.frmDochShaot = OpenDoch()

@@ -37,15 +37,22 @@ Public Class FormsTests
                    bus.Show()
                    bus.txtShem.Text = "מאפיית הגליל"
                    bus.txtTel.Text = "04-1234567"
+                   bus.txtLogo.Text = "missing.jpg"
                    Assert.Contains("עודכנו בהצלחה", Dialogs.Run(Sub() bus.btnSave.PerformClick()).All)
                    Assert.True(bus.IsDisposed)
                    Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM tblBus"))
 
                    Dim main As ShaotAvoda.frmMain = MyProject.Forms.frmMain
-                   main.Show()
+                   ' A load that failed on the missing logo would close the program through its exit box.
+                   Dialogs.Run(Sub() main.Show())
                    Assert.Equal("מאפיית הגליל", main.lblShem.Text)
                    Assert.StartsWith("טלפון: 04-1234567", main.lblTelFax.Text)
+                   Assert.Null(main.imgLogo.Image)
                    main.Dispose()
+                   Dim clock As New Nochechut.frmMain()
+                   clock.Show()
+                   Assert.Equal("מאפיית הגליל", clock.lblShem.Text)
+                   clock.Dispose()
 
                    bus = MyProject.Forms.frmBus
                    bus.Show()

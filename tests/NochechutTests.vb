@@ -21,8 +21,10 @@ Public Class NochechutTests
     Public Sub ClocksInOutAndInAgain()
         Ui.Run(Sub()
                    Dim clock As Nochechut.frmMain = OpenClock(Today.AddDays(30))
+                   Db.Exec("UPDATE tblOvdim SET OvedPic = 'missing.jpg'")
 
                    Enter(clock, "08:00:00", "1234")
+                   Assert.Equal(64, clock.imgOvedPic.Image.Width)
                    Assert.Equal(0.0, CDbl(Db.Scalar("SELECT CAST(TimeOut AS REAL) FROM tblShaot")))
                    Assert.Equal(Today.ToOADate(), CDbl(Db.Scalar("SELECT CAST(Wdate AS REAL) FROM tblShaot")))
                    Assert.Equal("דנה כהן", clock.dtgOvdimNow.Rows(0).Cells(2).Value)

@@ -38,12 +38,22 @@ Public Class OvdimTests
 
                    Dim ovdim As ShaotAvoda.frmOvdim = OpenOvdim()
                    FillNew(ovdim, "2345", "45.5", "8", "לוי")
+                   ' 5784 is a leap year, with Adar I and Adar II before Nisan.
+                   ovdim.txtBdate.Value = New Date(2024, 3, 25)
+                   Assert.Equal("טו באדר ב שנת 5784", ovdim.txtHebrewBdate.Text)
+                   ovdim.txtBdate.Value = New Date(2024, 4, 23)
+                   Assert.Equal("טו בניסן שנת 5784", ovdim.txtHebrewBdate.Text)
                    ovdim.txtBdate.Value = New Date(1990, 4, 10)
                    Assert.Equal("טו בניסן שנת 5750", ovdim.txtHebrewBdate.Text)
                    Dim dialog As OpenFileDialog = ovdim.GetType().GetField("Ofd", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ovdim)
                    dialog.FileName = picture
-                   Dialogs.Run(Sub() ovdim.btnOvedPicLoad.PerformClick())
+                   Dialogs.Run(Sub() ovdim.btnOvedPicLoad.PerformClick(), onForm:=Sub(f) CType(f.AcceptButton, Button).PerformClick())
                    Dim saved As String = ovdim.txtOvedPic.Text
+                   Assert.StartsWith("picoved", saved)
+                   ' Cancelling the dialog the next time keeps the picture picked before.
+                   Assert.Contains("לא נבחרה תמונת עובד", Dialogs.Run(Sub() ovdim.btnOvedPicLoad.PerformClick()).All)
+                   Assert.Equal(saved, ovdim.txtOvedPic.Text)
+                   Assert.Contains("could not be copied", Dialogs.Run(Sub() ovdim.CopyFile(picture, "/no-such-folder/" & saved)).All)
                    Assert.Contains("הוספת עובד חדש בוצע בהצלחה", Dialogs.Run(Sub() ovdim.btnSave.PerformClick()).All)
                    Assert.True(ovdim.IsDisposed)
                    Assert.True(IO.File.Exists(IO.Path.Combine(ShaotAvoda.modGlobals.App_Path(), "pics", saved)))
@@ -58,6 +68,12 @@ Public Class OvdimTests
                    Assert.Equal("טו בניסן שנת 5750", ovdim.txtHebrewBdate.Text)
                    Assert.Equal(saved, ovdim.txtOvedPic.Text)
                    Assert.Equal(8, ovdim.imgOvedPic.Image.Width)
+
+                   ' An employee with no address and no picture file shows with NoPic.jpg, 64 wide.
+                   Db.Exec("UPDATE tblOvdim SET Address = NULL, OvedPic = 'missing.jpg' WHERE Lname = 'כהן'")
+                   Choose(ovdim, "כהן")
+                   Assert.Equal("", ovdim.txtAddress.Text)
+                   Assert.Equal(64, ovdim.imgOvedPic.Image.Width)
                    ovdim.Dispose()
                    IO.File.Delete(IO.Path.Combine(ShaotAvoda.modGlobals.App_Path(), "pics", saved))
                End Sub)
@@ -108,6 +124,7 @@ Public Class OvdimTests
                    ovdim.txtSisma.Text = "1234"
                    Assert.Contains("כבר קיימת עבור עובד אחר", Dialogs.Run(Sub() ovdim.btnUpdate.PerformClick()).All)
                    Assert.Equal("2345", Db.Scalar("SELECT Sisma FROM tblOvdim WHERE Fname = 'רונן'"))
+                   Assert.Equal(2, ovdim.dtgOvdimList.Rows.Count)
                    ovdim.Dispose()
                End Sub)
     End Sub
@@ -157,6 +174,8 @@ Public Class OvdimTests
                    email.Show()
                    email.txtTo.Text = ""
                    Assert.Contains("יש להוסיף נמען", Dialogs.Run(Sub() email.btnSend.PerformClick()).All)
+                   email.txtTo.Text = "דנה@mail.example,"
+                   Assert.Contains("נסיון שליחת דואר נכשל", Dialogs.Run(Sub() email.btnSend.PerformClick()).All)
                    email.Dispose()
 
                    Assert.Contains("לא בוצעה אף פעולה", Dialogs.Run(Sub() ovdim.btnBitul.PerformClick()).All)

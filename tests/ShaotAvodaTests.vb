@@ -21,6 +21,9 @@ Public Class ShaotAvodaTests
                    Db.AddEmployee("דנה", "כהן", "1234")
                    Dim shaot As ShaotAvoda.frmShaotAvoda = OpenShaot("כהן")
                    Assert.Contains("דנה כהן", shaot.lblSikumShaot.Text)
+                   shaot.txtIn.Text = "08:00"
+                   shaot.txtOut.Text = "16:30"
+                   Assert.Contains("לא נבחרה שורת שעות לעדכון", Dialogs.Run(Sub() shaot.btnUpdateWorkDayHours.PerformClick()).All)
 
                    shaot.txtTdate.SetDate(Today)
                    shaot.txtIn.Text = "08:00"

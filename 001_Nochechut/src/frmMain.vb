@@ -139,7 +139,11 @@ Public Class frmMain
 
         ' The logo file name is taken relative to the pics folder beside the application.
         LogoEsek = App_Path() + "/pics/" & ds.Tables("PirteyEsek").Rows(0).Item("Logo")
-        imgLogo.Load(LogoEsek)
+        ' A logo file that is missing or unreadable leaves the logo empty.
+        Try
+            imgLogo.Load(LogoEsek)
+        Catch ex As Exception
+        End Try
         imgLogo.SizeMode = PictureBoxSizeMode.Zoom
 
         con.Close()
@@ -198,11 +202,16 @@ Public Class frmMain
 
                     lblShemOved.Text = dsSS.Tables("Sisma").Rows(0).Item("Fname") & " " & dsSS.Tables("Sisma").Rows(0).Item("Lname")
                     Dim Ovedi As Int64 = dsSS.Tables("Sisma").Rows(0).Item("OvedId")
-                    imgOvedPic.Load(App_Path() + "/pics/" & dsSS.Tables("Sisma").Rows(0).Item("OvedPic"))
+                    ' A picture file that is missing or unreadable shows NoPic.jpg instead.
+                    Try
+                        imgOvedPic.Load(App_Path() + "/pics/" & dsSS.Tables("Sisma").Rows(0).Item("OvedPic"))
+                    Catch ex As Exception
+                        imgOvedPic.Load(App_Path() + "/pics/NoPic.jpg")
+                    End Try
                     imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom
 
                     dsSS.Clear()
-                    sqlSS = "SELECT * FROM tblShaot WHERE (Sisma = ?) AND (Wdate = #" & Format(Today.Date, "MM/dd/yyyy") & "#)"
+                    sqlSS = "SELECT * FROM tblShaot WHERE (Sisma = ?) AND (Wdate = #" & Format(Today.Date, "MM/dd/yyyy") & "#) ORDER BY TimeIn"
                     daSS = New OleDb.OleDbDataAdapter(sqlSS, con)
                     daSS.SelectCommand.Parameters.AddWithValue("Sisma", txtOvedSisma)
                     daSS.Fill(dsSS, "InOrOut")

@@ -54,7 +54,9 @@ Public Class frmDochShaot
     End Sub
 
     Private Sub LoadOvdimList()
-        con.Open()
+        If con.State = ConnectionState.Closed Then
+            con.Open()
+        End If
 
         ' From here on, any failing line is skipped, so con.Close is still reached when the query
         ' or the column setup fails.
@@ -222,7 +224,7 @@ Public Class frmDochShaot
         Dim Pratim As String
 
         ' Rows(0) needs OvedIdChosen to match a tblOvdim row. An empty result throws here.
-        Pratim = dsPT.Tables("PirteyOved").Rows(0).Item("Address")
+        Pratim = dsPT.Tables("PirteyOved").Rows(0).Item("Address").ToString
         Pratim = Pratim & ", " & dsPT.Tables("PirteyOved").Rows(0).Item("City")
         Pratim = Pratim & "  " & dsPT.Tables("PirteyOved").Rows(0).Item("Zip") & vbCrLf
         Pratim = Pratim & "סטאטוס: " & dsPT.Tables("PirteyOved").Rows(0).Item("Matzav")
@@ -248,8 +250,12 @@ Public Class frmDochShaot
         lblBasic.Text = Pratim
 
         ' The picture file name comes from OvedPic and is looked for under the pics folder of
-        ' App_Path().
-        imgOvedPic.Load(App_Path() & "/pics/" & dsPT.Tables("PirteyOved").Rows(0).Item("OvedPic"))
+        ' App_Path(). A file that is missing or unreadable shows NoPic.jpg instead.
+        Try
+            imgOvedPic.Load(App_Path() & "/pics/" & dsPT.Tables("PirteyOved").Rows(0).Item("OvedPic"))
+        Catch ex As Exception
+            imgOvedPic.Load(App_Path() & "/pics/NoPic.jpg")
+        End Try
         imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom
 
         lblSacharYomi.Text = dsPT.Tables("PirteyOved").Rows(0).Item("SacharShaa")
@@ -268,18 +274,21 @@ Public Class frmDochShaot
         BasisYomi = Val(lblBasisYomi.Text)
         SachaKayam = Val(lblSacharYomi.Text)
 
-        con.Open()
+        If con.State = ConnectionState.Closed Then
+            con.Open()
+        End If
 
         dsSH.Clear()
         ' Each pair's minutes are divided by 60 to give decimal hours: 08:00 to 16:30 is 510
         ' minutes, or 8.5 hours. Up to BasisYomi hours are regular, the next 2 are at 125% and the
         ' rest at 150%. Example: BasisYomi 8 and 11.5 hours give 8 / 2 / 1.5. This grid splits
-        ' each pair on its own, unlike the daily summary.
+        ' each pair on its own, unlike the daily summary. A pair still open (TimeOut 0, as the
+        ' clock leaves it until the clock-out) counts no hours yet.
         sqlSH = "SELECT DISTINCTROW tblOvdim.OvedId, tblOvdim.Fname, tblOvdim.Lname, tblOvdim.Zehut, " & _
                  "tblOvdim.Bdate, tblOvdim.Address, tblOvdim.City, tblOvdim.Zip, tblOvdim.Tel, tblOvdim.Pel, " & _
                  "tblOvdim.BasisYomi, tblOvdim.SacharShaa , tblOvdim.Sisma, tblOvdim.Remark, tblShaot.OvedId, " & _
                  "tblShaot.Wdate, tblShaot.TimeIn, tblShaot.TimeOut, tblShaot.Remark, " & _
-                 "(DateDiff('n',[TimeIn],[TimeOut]))/60 AS SachShaot, " & _
+                 "(DateDiff('n',[TimeIn],IIf([TimeOut]=0,[TimeIn],[TimeOut])))/60 AS SachShaot, " & _
                  "IIf(([SachShaot]<" & BasisYomi & "),([SachShaot]),(" & BasisYomi & ")) AS Regilot, " & _
                  "IIf([SachShaot]>(" & BasisYomi & ") And [SachShaot]<=(" & BasisYomi & "+2),[SachShaot]-" & BasisYomi & _
                  ",IIf([SachShaot]>(" & BasisYomi & "+2),2,0)) AS Sach125, " & _
@@ -375,16 +384,19 @@ Public Class frmDochShaot
         BasisYomi = Val(lblBasisYomi.Text)
         SacharKayam = Val(lblSacharYomi.Text)
 
-        con.Open()
+        If con.State = ConnectionState.Closed Then
+            con.Open()
+        End If
 
         dsSK.Clear()
 
         ' The Sum adds up every clock-in/out pair of a date before the split, so a day worked in
         ' several shifts is charged overtime on its total. Example: BasisYomi 8 and two shifts of
         ' 5 and 6 hours give 11 hours: Regilot 8, Sach125 2, Sach150 1. With SacharKayam 40 the
-        ' day pays 40*8 + 40*1.25*2 + 40*1.5*1 = 320 + 100 + 60 = 480.
+        ' day pays 40*8 + 40*1.25*2 + 40*1.5*1 = 320 + 100 + 60 = 480. A pair still open (TimeOut
+        ' 0) counts no hours yet.
         sqlSK = "SELECT tblShaot.Wdate, " & _
-                "Sum((DateDiff('n',[TimeIn],[TimeOut]))/60) AS SachShaot, " & _
+                "Sum((DateDiff('n',[TimeIn],IIf([TimeOut]=0,[TimeIn],[TimeOut])))/60) AS SachShaot, " & _
                 "IIf(([SachShaot]<" & BasisYomi & "),([SachShaot]),(" & BasisYomi & ")) AS Regilot, " & _
                 "IIf([SachShaot]>(" & BasisYomi & ") And [SachShaot]<=(" & BasisYomi & "+2),[SachShaot]-" & BasisYomi & ",IIf([SachShaot]>(" & BasisYomi & "+2),2,0)) AS Sach125, " & _
                 "IIf([SachShaot]>(" & BasisYomi & "+2),[SachShaot]-(" & BasisYomi & "+2),0) AS Sach150, " & _

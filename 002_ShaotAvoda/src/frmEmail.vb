@@ -65,9 +65,6 @@ Public Class frmEmail
         Dim emailAddress = Me.txtTo.Text.Split(New Char() {","c})
         msg.Subject = Me.txtSubject.Text
         Dim i As Byte
-        For i = 0 To emailAddress.Length - 1
-            msg.To.Add(emailAddress(i))
-        Next
         ' The fixed account is always the sender. Only the display name changes, and UTF-8 encodes
         ' a Hebrew name.
         msg.From = New System.Net.Mail.MailAddress(myEmail, frmMain.lblShem.Text, System.Text.Encoding.UTF8)
@@ -84,6 +81,10 @@ Public Class frmEmail
         strMesg += ""
         msg.Body = strMesg
         Try
+            ' To.Add throws on an empty or invalid piece, which ends in the failure message below.
+            For i = 0 To emailAddress.Length - 1
+                msg.To.Add(emailAddress(i))
+            Next
             client.EnableSsl = True
             client.Credentials = New System.Net.NetworkCredential(myEmail, "YOUR_SMTP_PASSWORD")
             client.Port = CInt("587")

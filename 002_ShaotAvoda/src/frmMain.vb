@@ -339,7 +339,11 @@ Public Class frmMain
         Me.lblEmail.Text = ds.Tables("PirteyEsek").Rows(0).Item("Email")
 
         LogoEsek = App_Path() + "/pics/" & ds.Tables("PirteyEsek").Rows(0).Item("Logo")
-        imgLogo.Load(LogoEsek)
+        ' A logo file that is missing or unreadable leaves the logo empty.
+        Try
+            imgLogo.Load(LogoEsek)
+        Catch ex As Exception
+        End Try
         imgLogo.SizeMode = PictureBoxSizeMode.Zoom
 
         con.Close()

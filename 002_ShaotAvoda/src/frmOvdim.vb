@@ -32,7 +32,7 @@ Public Class frmOvdim
     Dim Yom, Chodesh, Shana As Integer
     Dim Ivri As String
 
-    Public Declare Function apiCopyFile Lib "kernel32" Alias "CopyFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String, ByVal bFailIfExists As Long) As Long
+    Public Declare Function apiCopyFile Lib "kernel32" Alias "CopyFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String, ByVal bFailIfExists As Integer) As Integer
 
 #Region "המרת תאריך לועזי לעברי והצגתו בטקסטבוקס"
     Public Function LoaziToHeb(ByVal dt As Date) As Integer()
@@ -104,7 +104,7 @@ Public Class frmOvdim
                 dr("Matzav") = cmbMatzav.Text
                 dr("Paeil") = cmbPaeil.Text
                 dr("Zachar") = cmbZachar.Text
-                dr("Bdate") = txtBdate.Text
+                dr("Bdate") = txtBdate.Value.Date
                 dr("Zehut") = txtZehut.Text
                 dr("Yeladim") = txtYeladim.Text
                 dr("Tel") = txtTel.Text
@@ -156,7 +156,8 @@ Public Class frmOvdim
 
         Else 'בדיקה האם מספר שנבחר לסיסמא אינו כפול
             con.Open()  'תבאו לי את טבלת עובד
-            ds.Clear()
+            ' Only this check's table is cleared: ds also holds OvdimList, which the grid shows.
+            If ds.Tables.Contains("BdokSisma") Then ds.Tables("BdokSisma").Clear()
             sql = "SELECT * FROM tblOvdim WHERE Sisma = ?"
             da = New OleDbDataAdapter(sql, con)
             da.SelectCommand.Parameters.AddWithValue("@Sisma", txtSisma.Text)
@@ -181,7 +182,8 @@ Public Class frmOvdim
 
         Else 'בדיקה האם מספר שנבחר לסיסמא אינו כפול
             con.Open()  'תבאו לי את טבלת עובד
-            ds.Clear()
+            ' Only this check's table is cleared: ds also holds OvdimList, which the grid shows.
+            If ds.Tables.Contains("BdokSismaLoOtoOved") Then ds.Tables("BdokSismaLoOtoOved").Clear()
             ' The current employee is excluded, so saving an unchanged own code passes.
             sql = "SELECT * FROM tblOvdim WHERE (Sisma = ?) AND (OvedId <> " & OvedIdUserChoose & ")"
             da = New OleDbDataAdapter(sql, con)
@@ -244,7 +246,7 @@ Public Class frmOvdim
                 dsUC.Tables("Idkun").Rows(0)("Matzav") = cmbMatzav.Text 'עדכון טבלת עובד בהיבט  מצב משפחתי
                 dsUC.Tables("Idkun").Rows(0)("Paeil") = cmbPaeil.Text 'עדכון טבלת עובד בהיבט פעיל
                 dsUC.Tables("Idkun").Rows(0)("Zachar") = cmbZachar.Text 'עדכון טבלת עובד בהיבט  מין
-                dsUC.Tables("Idkun").Rows(0)("Bdate") = txtBdate.Text 'עדכון טבלת עובד בהיבט ת.לידה לועזי
+                dsUC.Tables("Idkun").Rows(0)("Bdate") = txtBdate.Value.Date 'עדכון טבלת עובד בהיבט ת.לידה לועזי
                 dsUC.Tables("Idkun").Rows(0)("HebrewBdate") = txtHebrewBdate.Text 'עדכון טבלת עובד בהיבט   ת.לידה עברי
                 dsUC.Tables("Idkun").Rows(0)("Zehut") = txtZehut.Text 'עדכון טבלת עובד בהיבט  תעודת זהות
                 dsUC.Tables("Idkun").Rows(0)("Yeladim") = txtYeladim.Text 'עדכון טבלת עובד בהיבט מס' ילדים
@@ -488,8 +490,8 @@ Public Class frmOvdim
 
     Private Sub txtBdate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBdate.ValueChanged
         Dim Mydate As Date
-        ' The picker text uses the dd/MM/yyyy custom format set in Load.
-        Mydate = CDate(txtBdate.Text)
+        ' The picker's value, not its dd/MM/yyyy text, which the culture may read month first.
+        Mydate = txtBdate.Value
         Yom = DatePart(DateInterval.Day, Mydate) 'מס' ליום
         Chodesh = DatePart(DateInterval.Month, Mydate) 'מס' לחודש
         Shana = DatePart(DateInterval.Year, Mydate) 'מס' לשנה
@@ -567,6 +569,9 @@ Public Class frmOvdim
                 Ivri = "לא"
         End Select
         Dim stArr2 = lzwArr(1).ToString 'מכניס את מקום חודש במערך התאריך
+        ' A leap year has 13 months: 6 is Adar I, 7 Adar II, and Nisan to Elul are 8 to 13.
+        Dim Meuberet As Boolean = New HebrewCalendar().IsLeapYear(lzwArr(0))
+        If Meuberet And lzwArr(1) > 6 Then stArr2 = (lzwArr(1) - 1).ToString
         Select Case stArr2 'מיושר את החודשים בכתיב עברי
             Case 1
                 Ivri = Ivri & " בתשרי"
@@ -595,6 +600,8 @@ Public Class frmOvdim
 
 
         End Select
+        If Meuberet And lzwArr(1) = 6 Then Ivri = Ivri & " א"
+        If Meuberet And lzwArr(1) = 7 Then Ivri = Ivri & " ב"
         ' The day is shown in Hebrew letters and the year stays a number. For example, day 15,
         ' month 7 and year N give "טו בניסן שנת N".
         txtHebrewBdate.Text = Ivri & " שנת " & lzwArr(0).ToString
@@ -602,7 +609,8 @@ Public Class frmOvdim
     Private Sub btnOvedPicLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOvedPicLoad.Click
         Ofd.Title = "בחר תמונת עובד"
         Ofd.Filter = "jpeg(*.jpg)|*.jpg|bmp(*.bmp)|*.bmp|gif(*.gif)|*.gif"
-        Ofd.ShowDialog()
+        ' A cancel would leave an earlier pick's name in the reused dialog, so it is cleared.
+        If Ofd.ShowDialog() <> DialogResult.OK Then Ofd.FileName = ""
         ShemTmuna = Ofd.FileName  'שם הקובץ בהשמת תמונת עובד
         ' An empty file name means no picture was chosen, and the previous picture settings stay.
         If String.IsNullOrEmpty(ShemTmuna) Then
@@ -638,6 +646,8 @@ Public Class frmOvdim
         Else 'Copy file.
             ' A last argument of 0 lets CopyFileA overwrite an existing destination file.
             Dim bInt As Long = apiCopyFile(SourceFile, DestFile, 0)
+            ' CopyFileA answers 0 when the copy failed.
+            If bInt = 0 Then MsgBox(Chr(34) & SourceFile & Chr(34) & " could not be copied to " & Chr(34) & DestFile & Chr(34) & ".")
 
         End If
     End Sub
@@ -707,7 +717,7 @@ Public Class frmOvdim
 
         txtFname.Text = dsUC.Tables("Oved").Rows(0)("Fname") 'שם פרטי
         txtLname.Text = dsUC.Tables("Oved").Rows(0)("Lname") 'שם משפחה
-        txtAddress.Text = dsUC.Tables("Oved").Rows(0)("Address") 'כתובת
+        txtAddress.Text = dsUC.Tables("Oved").Rows(0)("Address").ToString 'כתובת
         txtCity.Text = dsUC.Tables("Oved").Rows(0)("City") 'עיר
         txtZip.Text = dsUC.Tables("Oved").Rows(0)("Zip") 'מיקוד
         cmbMatzav.Text = dsUC.Tables("Oved").Rows(0)("Matzav") 'מצב משפחתי
@@ -732,7 +742,12 @@ Public Class frmOvdim
         ' Both names start equal to the stored one, so an update sees no picture change until a
         ' new file is picked.
         ShemKovetzChadash = txtOvedPic.Text
-        imgOvedPic.Load(App_Path() & "/pics/" & txtOvedPic.Text)  'מכניס תמונה כאשר הטקסטבוקס מעודכן
+        ' A picture file that is missing or unreadable shows NoPic.jpg instead.
+        Try
+            imgOvedPic.Load(App_Path() & "/pics/" & txtOvedPic.Text)  'מכניס תמונה כאשר הטקסטבוקס מעודכן
+        Catch ex As Exception
+            imgOvedPic.Load(App_Path() & "/pics/NoPic.jpg")
+        End Try
         imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom 'מתאים את התמונה ל-imgOvedPic
         MaxRowsUC = dsUC.Tables("Oved").Rows.Count  'סופרים את כמות השורות במאגר הנתונים לפי מגבלת המשתמש
         incDecUC = 0

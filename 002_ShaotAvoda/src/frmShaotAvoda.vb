@@ -279,8 +279,8 @@ Public Class frmShaotAvoda
     End Sub
 
     ''' <summary>
-    ''' Updates the single row whose ShaotId is ShaotIdChoose. Rows(0) assumes the query found that
-    ''' row.
+    ''' Updates the single row whose ShaotId is ShaotIdChoose. When the query finds no such row (no
+    ''' row of the grid entered yet), nothing is updated.
     ''' </summary>
     Private Sub btnUpdateWorkDayHours_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateWorkDayHours.Click
         InTimeTemp = txtIn.Text
@@ -309,6 +309,11 @@ Public Class frmShaotAvoda
 
         'fill the dataset
         daUP.Fill(dsUP, "IdkunShaot")
+        If dsUP.Tables("IdkunShaot").Rows.Count = 0 Then
+            con.Close()
+            MsgBox("לא נבחרה שורת שעות לעדכון", MsgBoxStyle.Critical, "שגיאה")
+            Exit Sub
+        End If
 
         'Update daUP adapter 
         Dim cbUP As OleDbCommandBuilder

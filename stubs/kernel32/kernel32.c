@@ -42,7 +42,7 @@ static void resolve(const char *windowsPath, char *out, size_t size)
     }
 }
 
-long long CopyFileA(const char *existingFileName, const char *newFileName, long long failIfExists)
+int CopyFileA(const char *existingFileName, const char *newFileName, int failIfExists)
 {
     char source[4096], destination[4096], buffer[65536];
     struct stat st;
