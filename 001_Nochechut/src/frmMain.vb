@@ -202,12 +202,7 @@ Public Class frmMain
 
                     lblShemOved.Text = dsSS.Tables("Sisma").Rows(0).Item("Fname") & " " & dsSS.Tables("Sisma").Rows(0).Item("Lname")
                     Dim Ovedi As Int64 = dsSS.Tables("Sisma").Rows(0).Item("OvedId")
-                    ' A picture file that is missing or unreadable shows NoPic.jpg instead.
-                    Try
-                        imgOvedPic.Load(App_Path() + "/pics/" & dsSS.Tables("Sisma").Rows(0).Item("OvedPic"))
-                    Catch ex As Exception
-                        imgOvedPic.Load(App_Path() + "/pics/NoPic.jpg")
-                    End Try
+                    LoadOvedPic(imgOvedPic, App_Path() + "/pics/" & dsSS.Tables("Sisma").Rows(0).Item("OvedPic"))
                     imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom
 
                     dsSS.Clear()

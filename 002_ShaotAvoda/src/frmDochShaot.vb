@@ -250,12 +250,8 @@ Public Class frmDochShaot
         lblBasic.Text = Pratim
 
         ' The picture file name comes from OvedPic and is looked for under the pics folder of
-        ' App_Path(). A file that is missing or unreadable shows NoPic.jpg instead.
-        Try
-            imgOvedPic.Load(App_Path() & "/pics/" & dsPT.Tables("PirteyOved").Rows(0).Item("OvedPic"))
-        Catch ex As Exception
-            imgOvedPic.Load(App_Path() & "/pics/NoPic.jpg")
-        End Try
+        ' App_Path().
+        LoadOvedPic(imgOvedPic, App_Path() & "/pics/" & dsPT.Tables("PirteyOved").Rows(0).Item("OvedPic"))
         imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom
 
         lblSacharYomi.Text = dsPT.Tables("PirteyOved").Rows(0).Item("SacharShaa")

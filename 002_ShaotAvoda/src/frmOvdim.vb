@@ -742,12 +742,7 @@ Public Class frmOvdim
         ' Both names start equal to the stored one, so an update sees no picture change until a
         ' new file is picked.
         ShemKovetzChadash = txtOvedPic.Text
-        ' A picture file that is missing or unreadable shows NoPic.jpg instead.
-        Try
-            imgOvedPic.Load(App_Path() & "/pics/" & txtOvedPic.Text)  'מכניס תמונה כאשר הטקסטבוקס מעודכן
-        Catch ex As Exception
-            imgOvedPic.Load(App_Path() & "/pics/NoPic.jpg")
-        End Try
+        LoadOvedPic(imgOvedPic, App_Path() & "/pics/" & txtOvedPic.Text)  'מכניס תמונה כאשר הטקסטבוקס מעודכן
         imgOvedPic.SizeMode = PictureBoxSizeMode.Zoom 'מתאים את התמונה ל-imgOvedPic
         MaxRowsUC = dsUC.Tables("Oved").Rows.Count  'סופרים את כמות השורות במאגר הנתונים לפי מגבלת המשתמש
         incDecUC = 0

@@ -36,4 +36,15 @@ Module modGlobals
         Return System.IO.Path.GetDirectoryName(GetType(modGlobals).Assembly.Location)
     End Function
 
+    ''' <summary>
+    ''' Loads an employee's picture into box; a file that is missing or unreadable shows NoPic.jpg.
+    ''' </summary>
+    Public Sub LoadOvedPic(box As PictureBox, path As String)
+        Try
+            box.Load(path)
+        Catch ex As Exception
+            box.Load(App_Path() & "/pics/NoPic.jpg")
+        End Try
+    End Sub
+
 End Module
