@@ -87,7 +87,7 @@ Public Class frmEmail
             Next
             client.EnableSsl = True
             client.Credentials = New System.Net.NetworkCredential(myEmail, "YOUR_SMTP_PASSWORD")
-            client.Port = CInt("587")
+            client.Port = 587
             ' Sends synchronously on the UI thread, so the form stays frozen until delivery or the
             ' client's timeout.
             client.Send(msg)

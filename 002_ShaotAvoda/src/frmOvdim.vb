@@ -645,7 +645,7 @@ Public Class frmOvdim
             MsgBox(Chr(34) & SourceFile & Chr(34) & " is not valid file name.")
         Else 'Copy file.
             ' A last argument of 0 lets CopyFileA overwrite an existing destination file.
-            Dim bInt As Long = apiCopyFile(SourceFile, DestFile, 0)
+            Dim bInt As Integer = apiCopyFile(SourceFile, DestFile, 0)
             ' CopyFileA answers 0 when the copy failed.
             If bInt = 0 Then MsgBox(Chr(34) & SourceFile & Chr(34) & " could not be copied to " & Chr(34) & DestFile & Chr(34) & ".")
 
@@ -752,7 +752,7 @@ Public Class frmOvdim
     Private Sub btnSendEmailToOved_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendEmailToOved.Click
         ' The flag is set before the email form opens, so it is already in place when that form
         ' loads.
-        EmailIndicator = 1
+        EmailIndicator = EmailFromOvdimEnum.OvdimForm
         frmEmail.ShowDialog()
     End Sub
 End Class
