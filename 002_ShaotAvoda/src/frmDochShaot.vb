@@ -180,8 +180,6 @@ Public Class frmDochShaot
 
         Dim CurRow As Integer
         CurRow = dtgOvdimList.CurrentRow.Index
-        Dim SerialLine As Integer
-        SerialLine = 0
 
         ' The displayed name is first name then last name, taken from columns 2 and 1.
         OvedIdChosen = dtgOvdimList(0, CurRow).Value.ToString
@@ -263,12 +261,10 @@ Public Class frmDochShaot
     Private Sub HatzegShaotOvedChodshi()
         'Loading "Shaot Chodshi" of chosen Oved_Id.*************** 
         Dim BasisYomi As Double
-        Dim SachaKayam As Double
 
         ' Val reads the leading number of the label text and gives 0 when there is none. In that
         ' case every hour counts as overtime.
         BasisYomi = Val(lblBasisYomi.Text)
-        SachaKayam = Val(lblSacharYomi.Text)
 
         If con.State = ConnectionState.Closed Then
             con.Open()

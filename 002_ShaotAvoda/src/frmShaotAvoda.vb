@@ -447,7 +447,6 @@ Public Class frmShaotAvoda
     ''' </summary>
     Private Sub dtgOvdimList_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgOvdimList.CellEnter
         Dim XRow As Integer = dtgOvdimList.CurrentRow.Index
-        Dim XCol As Integer = 0
         'set OvedId value for update
         OvedIdChosen = dtgOvdimList(0, XRow).Value.ToString
         'set Oved Sisma for insert
@@ -575,7 +574,6 @@ Public Class frmShaotAvoda
     ''' </summary>
     Private Sub dtgShaotChodshi_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgShaotChodshi.CellEnter
         Dim XRow As Integer = dtgShaotChodshi.CurrentRow.Index
-        Dim XCol As Integer = 0
         'set ShaotId for update and delete
         ShaotIdChoose = dtgShaotChodshi(0, XRow).Value.ToString
 
