@@ -232,10 +232,10 @@ Public Class frmMain
                         'Count how many record in this Dataset
 
                         'Insert new record
-                        Dim MyCommandInOut As New OleDb.OleDbCommandBuilder(daSS)
-                        Dim cmdOvedInOut As DataRow = dsSS.Tables("SaveNewKnisa").NewRow
+                        Dim cbInOut As New OleDb.OleDbCommandBuilder(daSS)
+                        Dim drOvedInOut As DataRow = dsSS.Tables("SaveNewKnisa").NewRow
 
-                        With cmdOvedInOut
+                        With drOvedInOut
                             .Item("OvedId") = Ovedi
                             .Item("Sisma") = txtOvedSisma
                             ' Date and time come from the labels, so the record matches what the
@@ -246,7 +246,7 @@ Public Class frmMain
                             .Item("Remark") = ""
                         End With
 
-                        dsSS.Tables("SaveNewKnisa").Rows.Add(cmdOvedInOut)
+                        dsSS.Tables("SaveNewKnisa").Rows.Add(drOvedInOut)
                         daSS.Update(dsSS, "SaveNewKnisa")
 
                         'Close connection
@@ -272,7 +272,7 @@ Public Class frmMain
                             lblBaruchHaba.ForeColor = Color.Purple
 
                             'Update record
-                            Dim CmdUpdateInOut As New OleDb.OleDbCommandBuilder(daSS)
+                            Dim cbUpdateInOut As New OleDb.OleDbCommandBuilder(daSS)
 
                             ' The UPDATE generated for daSS locates the row by the table's key
                             ' column, which SELECT * brings along. The time is the clock label's
@@ -298,10 +298,10 @@ Public Class frmMain
                             'Count how many record in this Dataset
 
                             'Insert new record
-                            Dim MyCommandInOut2 As New OleDb.OleDbCommandBuilder(daSS)
-                            Dim cmdOvedInOut2 As DataRow = dsSS.Tables("SaveKnisaNosefet").NewRow
+                            Dim cbInOut2 As New OleDb.OleDbCommandBuilder(daSS)
+                            Dim drOvedInOut2 As DataRow = dsSS.Tables("SaveKnisaNosefet").NewRow
 
-                            With cmdOvedInOut2
+                            With drOvedInOut2
                                 .Item("OvedId") = Ovedi
                                 .Item("Sisma") = txtOvedSisma
                                 .Item("Wdate") = lblDate.Text
@@ -309,7 +309,7 @@ Public Class frmMain
                                 .Item("TimeOut") = CDate("00:00")
                                 .Item("Remark") = ""
                             End With
-                            dsSS.Tables("SaveKnisaNosefet").Rows.Add(cmdOvedInOut2)
+                            dsSS.Tables("SaveKnisaNosefet").Rows.Add(drOvedInOut2)
                             daSS.Update(dsSS, "SaveKnisaNosefet")
 
                             'Close connection

@@ -363,7 +363,7 @@ Public Class frmDochShaot
 
     Private Sub HatzegShaotSikum()
         ' Loading "Shaot od kayam Lechol OvedID BeChodesh Uvashana"
-        Dim SackShaot As Double = 0
+        Dim SachShaot As Double = 0
         Dim Regilot As Double = 0
         Dim Sach125 As Double = 0
         Dim Sach150 As Double = 0
@@ -429,7 +429,7 @@ Public Class frmDochShaot
         End With
 
         SacharKayam = 0
-        SackShaot = 0
+        SachShaot = 0
         Regilot = 0
         Sach125 = 0
         Sach150 = 0
@@ -446,7 +446,7 @@ Public Class frmDochShaot
 
             ' Each Item value is late-bound and added to a Double. A DBNull here, such as a day
             ' with a missing TimeOut, cannot be added.
-            SackShaot += dsSK.Tables("SikumShaot").Rows(incDecSK).Item("SachShaot")
+            SachShaot += dsSK.Tables("SikumShaot").Rows(incDecSK).Item("SachShaot")
             Regilot += dsSK.Tables("SikumShaot").Rows(incDecSK).Item("Regilot")
             Sach125 += dsSK.Tables("SikumShaot").Rows(incDecSK).Item("Sach125")
             Sach150 += dsSK.Tables("SikumShaot").Rows(incDecSK).Item("Sach150")
@@ -455,7 +455,7 @@ Public Class frmDochShaot
 
         ' The query groups by date, so the row count is the number of distinct working days.
         lblSachYamim.Text = MaxRowsSK
-        lblSachShaot.Text = Format(SackShaot, "#,##0.00")
+        lblSachShaot.Text = Format(SachShaot, "#,##0.00")
         lblSachRegilot.Text = Format(Regilot, "#,##0.00")
         lblSach125.Text = Format(Sach125, "#,##0.00")
         lblSach150.Text = Format(Sach150, "#,##0.00")

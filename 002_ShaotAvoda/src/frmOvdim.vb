@@ -18,7 +18,7 @@ Public Class frmOvdim
     ''' read right after by save and update.
     ''' </summary>
     Dim SismaShguyaIndex As Byte 'משתנה המכריז על סיסמא שגויה
-    Dim ShgiatSacarOvedIndex As Byte ' משתנה המכריז על טעות בשכר לשעה
+    Dim ShgiatSacharOvedIndex As Byte ' משתנה המכריז על טעות בשכר לשעה
     Dim ShgiatBasisYomiIndex As Byte 'משתנה המכריז על טעות בבסיס יומי
     Dim OvedIdUserChoose As Long 'משתנה המכיל את קוד העובד שנבחר בעזרת לחיצת המשתמש בדאטה-גריד-וויו
     Dim Ofd As New OpenFileDialog 'פותח דיאלוג לבחירת קובץ
@@ -71,7 +71,7 @@ Public Class frmOvdim
             ' The LostFocus handlers are called directly so their checks also run when the field
             ' never lost focus before the click.
             txtSacharShaa_LostFocus(sender, e)
-            If ShgiatSacarOvedIndex = 1 Then Exit Sub
+            If ShgiatSacharOvedIndex = 1 Then Exit Sub
             txtBasisYomi_LostFocus(sender, e)
             If ShgiatBasisYomiIndex = 1 Then Exit Sub
             If String.IsNullOrEmpty(txtLname.Text) Then 'בקרה אם הוכנס שם משפחה לפני טעינת הרשומה
@@ -220,7 +220,7 @@ Public Class frmOvdim
             BdokKfilutSismaLoOtoOved()
             If SismaShguyaIndex = 1 Then Exit Sub
             txtSacharShaa_LostFocus(sender, e)
-            If ShgiatSacarOvedIndex = 1 Then Exit Sub
+            If ShgiatSacharOvedIndex = 1 Then Exit Sub
             txtBasisYomi_LostFocus(sender, e)
             If ShgiatBasisYomiIndex = 1 Then Exit Sub
             If String.IsNullOrEmpty(txtLname.Text) Then 'בקרה אם הוכנס שם משפחה לפני טעינת הרשומה
@@ -384,7 +384,7 @@ Public Class frmOvdim
                     ' The employee's hours rows are removed as well, right after the employee row.
                     sql = "DELETE FROM tblShaot WHERE OvedId = " & OvedIdUserChoose 'מוחק את השורות בטבלת שעות עובד
                     da = New OleDbDataAdapter(sql, con)
-                    da.Fill(ds, "MechaShaotkOved")
+                    da.Fill(ds, "MechakShaotOved")
                     MsgBox("המחיקה בוצעה בהצלחה", vbInformation, "מחיקה")
                 Else
                     MsgBox("פעולת מחיקת העובד בוטלה", vbExclamation + vbOKOnly, "ביטול מחיקה")
@@ -653,14 +653,14 @@ Public Class frmOvdim
     End Sub
 
     Private Sub txtSacharShaa_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSacharShaa.LostFocus
-        ShgiatSacarOvedIndex = 0
-        Dim Sases As Double
-        If IsNumeric(txtSacharShaa.Text) Then Sases = CDbl(txtSacharShaa.Text)
-        ' Sases stays 0 when the text is not numeric, so such text fails through the <= 0 test.
+        ShgiatSacharOvedIndex = 0
+        Dim SacharShaa As Double
+        If IsNumeric(txtSacharShaa.Text) Then SacharShaa = CDbl(txtSacharShaa.Text)
+        ' SacharShaa stays 0 when the text is not numeric, so such text fails through the <= 0 test.
         ' The accepted wage is above 0 and at most 9999.
-        If Len(txtSacharShaa.Text) = 0 Or Sases <= 0 Or Sases > 9999 Then 'בקרה על איכות שכר לשעה לעובד
+        If Len(txtSacharShaa.Text) = 0 Or SacharShaa <= 0 Or SacharShaa > 9999 Then 'בקרה על איכות שכר לשעה לעובד
             MsgBox("חובה לקבוע שכר לשעה עבור העובד", vbCritical + vbMsgBoxRight, "שגיאת שכר עובד")
-            ShgiatSacarOvedIndex = 1
+            ShgiatSacharOvedIndex = 1
             txtSacharShaa.Focus()
 
             Exit Sub
@@ -702,10 +702,10 @@ Public Class frmOvdim
         ' Column 0 is the hidden OvedId column, so this id is what the update, delete and
         ' duplicate-code checks act on. It changes whenever any grid cell is entered.
         OvedIdUserChoose = dtgOvdimList.Item(IndxColNow, IndxRowNow).Value.ToString ' מגדיר את המשתנה על-פי ההחזרה לפעולה
-        HatezgPirteyOved() 'מפעיל הליך של הצגת פרטי העובד הנבחר
+        HatzegPirteyOved() 'מפעיל הליך של הצגת פרטי העובד הנבחר
     End Sub
 
-    Private Sub HatezgPirteyOved()
+    Private Sub HatzegPirteyOved()
         'בוחר את כל הטבלה של עובדים בתנאי שקוד העובד שווה למיקומו של המצביע
         If con.State = ConnectionState.Closed Then
             con.Open()
