@@ -1,8 +1,8 @@
 Imports ShaotAvoda.My
 
 ''' <summary>
-''' The forms that ShaotAvoda's main window opens besides the jobs: the business details (frmBus),
-''' miscellaneous actions (frmShonot) and the dialog of the label בס"ד (frmAmi).
+''' The forms that ShaotAvoda's main window opens besides employees, work hours and the hours report:
+''' the business details (frmBus), miscellaneous actions (frmShonot) and the dialog of the label בס"ד (frmAmi).
 ''' </summary>
 Public Class FormsTests
 

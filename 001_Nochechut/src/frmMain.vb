@@ -408,9 +408,8 @@ Public Class frmMain
             OvdimNow()
         End If
 
-        ' Both tests are the same, so this runs once a minute, and the date label changes within a
-        ' minute of midnight.
-        If Mid(lblTime.Text, 7, 2) = "00" Or Mid(lblTime.Text, 7, 2) = "00" Then
+        ' This runs once a minute, so the date label changes within a minute of midnight.
+        If Mid(lblTime.Text, 7, 2) = "00" Then
             HatzegYomDate()
         End If
 

@@ -565,7 +565,7 @@ Public Class frmMain
         If Mid(Me.lblTime.Text, 7, 2) = "00" Or Mid(Me.lblTime.Text, 7, 2) = "30" Then
             OvdimNow()
         End If
-        If Mid(Me.lblTime.Text, 7, 2) = "00" Or Mid(Me.lblTime.Text, 7, 2) = "00" Then
+        If Mid(Me.lblTime.Text, 7, 2) = "00" Then
             HatzegYomDate()
         End If
     End Sub
