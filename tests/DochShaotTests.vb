@@ -96,6 +96,28 @@ Public Class DochShaotTests
                End Sub)
     End Sub
 
+    ' The report's Load fills both grids once with the employee and year that the work-hours form
+    ' left and a daily base of 0, where every 100% and 125% figure is whole; the later fills keep
+    ' their halves.
+    <Fact>
+    Public Sub ShowsTheSameHoursWhateverTheFormBeforeItLeft()
+        Ui.Run(Sub()
+                   Db.Create()
+                   Dim ovedId As Long = Db.AddEmployee("דנה", "כהן", "1234", 40, 8)
+                   Db.AddShift(ovedId, Day1, "08:00", "17:30")
+                   ShaotAvoda.OvedIdChosen = ovedId
+                   ShaotAvoda.ShanaNumNow = Day1.Year
+                   Dim doch As ShaotAvoda.frmDochShaot = MyProject.Forms.frmDochShaot
+                   doch.Show()
+                   doch.dtgOvdimList.CurrentCell = doch.dtgOvdimList.Rows(0).Cells(1)
+                   Assert.Equal("9.50 8.00 1.50 0.00", Cells(doch.dtgSikumShaot, "SachShaot", "Regilot", "Sach125", "Sach150"))
+                   Assert.Equal("1.50", doch.lblSach125.Text)
+                   doch.rdbInOutOnly.Checked = True
+                   Assert.Equal("9.50 8.00 1.50 0.00", Cells(doch.dtgShaotChodshi, "SachShaot", "Regilot", "Sach125", "Sach150"))
+                   doch.Dispose()
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub PrintsTheDailySummaryWithOrWithoutPay()
         Ui.Run(Sub()

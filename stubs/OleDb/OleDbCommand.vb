@@ -56,16 +56,19 @@ Namespace Global.System.Data.OleDb
             End Using
         End Function
 
-        ' Reads the whole result. Columns declared as dates come back as Date; a computed column takes
-        ' Double when any of its values is real, so one table holds 8 and 7.5 alike.
+        ' Reads the whole result. Columns declared as dates come back as Date; a computed column's
+        ' numbers are Double, whatever values one result holds, as Access types it by its expression:
+        ' a later Fill into the same table then keeps 7.5 where an earlier one held only 8.
         Friend Function ExecuteTable() As DataTable
             Dim table As New DataTable()
             Using cmd As SqliteCommand = Prepare()
                 Using r As SqliteDataReader = cmd.ExecuteReader()
                     Dim isDate(r.FieldCount - 1) As Boolean
+                    Dim computed(r.FieldCount - 1) As Boolean
                     Dim types(r.FieldCount - 1) As Type
                     For i As Integer = 0 To r.FieldCount - 1
                         Dim decl As String = r.GetDataTypeName(i).ToUpperInvariant()
+                        computed(i) = decl = ""
                         isDate(i) = decl.Contains("DATE") OrElse decl.Contains("TIME")
                         types(i) = If(isDate(i), GetType(Date), r.GetFieldType(i))
                     Next
@@ -79,6 +82,7 @@ Namespace Global.System.Data.OleDb
                                 values(i) = Date.FromOADate(r.GetDouble(i))
                             Else
                                 values(i) = r.GetValue(i)
+                                If computed(i) AndAlso TypeOf values(i) Is Long Then values(i) = CDbl(values(i))
                                 If types(i) Is GetType(Object) OrElse TypeOf values(i) Is Double Then types(i) = values(i).GetType()
                             End If
                         Next
