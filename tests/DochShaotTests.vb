@@ -17,6 +17,11 @@ Public Class DochShaotTests
         Db.AddShift(ovedId, Day2, "14:00", "20:00", "ערב")
         Db.AddShift(ovedId, Day2, "08:00", "13:00", "בוקר")
         Db.AddEmployee("רון", "לוי", "2345", paeil:="לא")
+        Return ShowDoch()
+    End Function
+
+    ' Opens the report and chooses the first employee of its list.
+    Private Shared Function ShowDoch() As ShaotAvoda.frmDochShaot
         Dim doch As ShaotAvoda.frmDochShaot = MyProject.Forms.frmDochShaot
         doch.Show()
         doch.dtgOvdimList.CurrentCell = doch.dtgOvdimList.Rows(0).Cells(1)
@@ -69,9 +74,7 @@ Public Class DochShaotTests
                    ' The clock's open shift: today's date and time in, TimeOut 0 until the clock-out.
                    Db.Exec("INSERT INTO tblShaot (OvedId, Sisma, Wdate, TimeIn, TimeOut, Remark) VALUES (@p0, '1234', @p1, @p2, 0, '')",
                            ovedId, Today, Today.AddHours(8))
-                   Dim doch As ShaotAvoda.frmDochShaot = MyProject.Forms.frmDochShaot
-                   doch.Show()
-                   doch.dtgOvdimList.CurrentCell = doch.dtgOvdimList.Rows(0).Cells(1)
+                   Dim doch As ShaotAvoda.frmDochShaot = ShowDoch()
                    Assert.StartsWith(", עיר", doch.lblBasic.Text)
                    Assert.Equal(64, doch.imgOvedPic.Image.Width)
                    Assert.Equal(Format(Today, "dd/MM/yyyy") & " 0.00 0.00 0.00 0.00 0.00",
@@ -107,9 +110,7 @@ Public Class DochShaotTests
                    Db.AddShift(ovedId, Day1, "08:00", "17:30")
                    ShaotAvoda.OvedIdChosen = ovedId
                    ShaotAvoda.ShanaNumNow = Day1.Year
-                   Dim doch As ShaotAvoda.frmDochShaot = MyProject.Forms.frmDochShaot
-                   doch.Show()
-                   doch.dtgOvdimList.CurrentCell = doch.dtgOvdimList.Rows(0).Cells(1)
+                   Dim doch As ShaotAvoda.frmDochShaot = ShowDoch()
                    Assert.Equal("9.50 8.00 1.50 0.00", Cells(doch.dtgSikumShaot, "SachShaot", "Regilot", "Sach125", "Sach150"))
                    Assert.Equal("1.50", doch.lblSach125.Text)
                    doch.rdbInOutOnly.Checked = True
