@@ -34,7 +34,10 @@ Public Class DochShaotTests
     End Function
 
     ' What frmDochPrint shows: the columns (name=caption), the rows, and every text of the report.
+    ' The print reads the business details off the main window, which these tests leave unloaded:
+    ' its clock, which would read the employees at work every half minute, stays stopped.
     Private Shared Function Print(doch As ShaotAvoda.frmDochShaot) As String()
+        MyProject.Forms.frmMain.tmrNow.Stop()
         Dim shown() As String = Nothing
         Dialogs.Run(Sub() doch.btnPrint.PerformClick(),
                     onForm:=Sub(f)

@@ -171,6 +171,8 @@ Public Class OvdimTests
                    Assert.Equal("הודעה לעובד דנה כהן", subject)
 
                    Dim email As ShaotAvoda.frmEmail = MyProject.Forms.frmEmail
+                   ' The send reads the business name off the main window, left unloaded here, as the report's print does.
+                   MyProject.Forms.frmMain.tmrNow.Stop()
                    email.Show()
                    email.txtTo.Text = ""
                    Assert.Contains("יש להוסיף נמען", Dialogs.Run(Sub() email.btnSend.PerformClick()).All)
